@@ -541,7 +541,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.ButtonClick
         Try
             Panel4.SendToBack()
             Panel5.SendToBack()

@@ -66,6 +66,12 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub PrintPageHandler(sender As Object, e As PrintPageEventArgs)
+        Using client As New Net.WebClient(), picture As Image = Image.FromStream(New MemoryStream(client.DownloadData(WebView22.Source)))
+            e.Graphics.DrawImage(picture, e.MarginBounds)
+        End Using
+    End Sub
+
     Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
         Try
             ' Sending Panel4, Panel5 and Panel6 back uncovers the controls beneath them; many
@@ -377,7 +383,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
+    Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click, ToolStripButton17.Click, ToolStripButton27.Click, ToolStripButton28.Click, ToolStripButton29.Click, ToolStripButton31.Click, ToolStripButton32.Click, ToolStripButton33.Click, WebView21.Click
         Try
             Panel4.SendToBack()
             Panel5.SendToBack()
@@ -502,7 +508,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SaveAsToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub SaveAsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem1.Click, ToolStripMenuItem2.Click
         Try
             SaveFileDialog1.Filter = "TextFile (*.txt;*.rtf)|*.txt;*.rtf|Batch File (*.bat)|*.bat|All Files (*.*)|*.*"
             SaveFileDialog1.FileName = "File name"
@@ -638,7 +644,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click
+    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click, ToolStripSplitButton2.ButtonClick, ToolStripMenuItem1.Click
         Try
             ' Writes the link list to the path in ToolStripLabel5. If that is not a writable path,
             ' the error is swallowed.
@@ -647,5 +653,81 @@ Partial Public Class Form1
         End Try
     End Sub
 
+
+    Private Sub SetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetupToolStripMenuItem.Click
+        Try
+            TextBox1.Text = My.Settings.Startsida
+            Panel8.BringToFront()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Try
+            My.Settings.Startsida = TextBox1.Text
+            My.Settings.Save()
+            Panel8.SendToBack()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Try
+            My.Settings.Homepage = TextBox1.Text
+            My.Settings.Save()
+            Panel8.SendToBack()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Try
+            Clipboard.Clear()
+            Panel7.SendToBack()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub FontSizeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FontSizeToolStripMenuItem.Click
+        Try
+            FontDialog1.Font = RichTextBox3.Font
+            If FontDialog1.ShowDialog() = DialogResult.OK Then
+                RichTextBox3.Font = FontDialog1.Font
+                My.Settings.Fontsize = FontDialog1.Font.Size.ToString
+                My.Settings.Save()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub FontColorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FontColorToolStripMenuItem.Click
+        Try
+            If ColorDialog1.ShowDialog() = DialogResult.OK Then
+                RichTextBox3.ForeColor = ColorDialog1.Color
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox1.TextChanged
+        Try
+            ToolStripButton8.Visible = RichTextBox1.TextLength > 0
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RichTextBox3_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox3.TextChanged
+        Try
+            RichTextBox3.Font = New Drawing.Font(RichTextBox3.Font.Name, CSng(My.Settings.Fontsize))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
+        Try
+            PrintWebView2Image(WebView22.Source.AbsoluteUri)
+        Catch ex As Exception
+        End Try
+    End Sub
 
 End Class

@@ -144,9 +144,9 @@ Partial Public Class Form1
                     ' shows 12. An uppercase X is left as it is.
                     ToolStripComboBox1.Text = ToolStripComboBox1.Text.Replace("x", "*")
                     Dim sc As Object
-                    ' Creates a late-bound COM object from its class ID. The calls on sc below are
-                    ' resolved only at run time, so this file needs Option Strict Off.
-                    sc = Activator.CreateInstance(Type.GetTypeFromCLSID(Guid.Parse("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")))
+                    ' Creates the Windows Script Control late-bound from its ProgId. The calls on sc
+                    ' below are resolved only at run time, so this file needs Option Strict Off.
+                    sc = CreateObject("MSScriptControl.ScriptControl")
                     sc.Language = "VBScript"
                     ' The text is run as a VBScript expression. If Eval returns Nothing, the box
                     ' keeps the typed text.
