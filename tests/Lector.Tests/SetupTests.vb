@@ -12,14 +12,17 @@ Public Class SetupTests
 
     <Fact>
     Public Sub StartPageIsStoredAndOnlyHomesButtonPartGoesThere()
+        Dim fontsize = Settings.Fontsize
         Using form = Started()
             form.SetupToolStripMenuItem.PerformClick()
             Assert.Equal(Settings.Startsida, form.TextBox1.Text)
             Assert.True(InFront(form.Panel8))
             form.TextBox1.Text = "http://localhost:8080/start.html"
             form.Button3.PerformClick()
-            Assert.Equal("http://localhost:8080/start.html", Settings.Startsida)
             Assert.False(InFront(form.Panel8))
+            Settings.Reload()
+            Assert.Equal("http://localhost:8080/start.html", Settings.Startsida)
+            Assert.Equal(fontsize, Settings.Fontsize)
 
             Dim before = form.WebView21.Source
             form.ToolStripButton3.PerformClick()

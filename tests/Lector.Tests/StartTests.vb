@@ -21,7 +21,7 @@ Public Class StartTests
                 form.ToolStripButton7.PerformClick()
                 Assert.True(InFront(form.Panel4))
                 browser.PerformClick()
-                Assert.True(InFront(form.Panel3), browser.Name)
+                Assert.True(InFront(form.Panel3))
             Next
             form.TextToolStripMenuItem.PerformClick()
             Assert.True(InFront(form.Panel6))
