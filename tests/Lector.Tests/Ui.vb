@@ -36,8 +36,8 @@ Friend Module Ui
 
     Friend Function Picture(colour As Color) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".jpg")
-        Using image As New Bitmap(40, 30)
-            Graphics.FromImage(image).Clear(colour)
+        Using image As New Bitmap(40, 30), canvas = Graphics.FromImage(image)
+            canvas.Clear(colour)
             image.Save(path, Imaging.ImageFormat.Jpeg)
         End Using
         Return path
