@@ -718,7 +718,9 @@ Partial Public Class Form1
 
     Private Sub RichTextBox3_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox3.TextChanged
         Try
-            RichTextBox3.Font = New Drawing.Font(RichTextBox3.Font.Name, CSng(My.Settings.Fontsize))
+            If RichTextBox3.Font.Size <> CSng(My.Settings.Fontsize) Then
+                RichTextBox3.Font = New Drawing.Font(RichTextBox3.Font.Name, CSng(My.Settings.Fontsize))
+            End If
         Catch ex As Exception
         End Try
     End Sub
