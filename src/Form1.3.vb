@@ -212,7 +212,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripButton21_Click(sender As Object, e As EventArgs) Handles ToolStripButton21.Click
+    Private Sub ToolStripButton21_Click(sender As Object, e As EventArgs) Handles ToolStripButton21.Click, ToolStripButton28.Click
         Try
             Panel8.SendToBack()
         Catch ex As Exception

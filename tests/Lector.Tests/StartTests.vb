@@ -27,6 +27,9 @@ Public Class StartTests
             Assert.True(InFront(form.Panel6))
             Raise(form.WebView21, "OnClick", EventArgs.Empty)
             Assert.True(InFront(form.Panel3))
+            form.SetupToolStripMenuItem.PerformClick()
+            form.ToolStripButton28.PerformClick()
+            Assert.True(InFront(form.Panel3))
 
             form.ToolStripButton13.PerformClick()
             Assert.Equal(300, form.Panel2.Width)
