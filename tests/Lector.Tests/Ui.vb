@@ -2,12 +2,6 @@
 
 ' Starts Form1 as the program does and drives it through its own controls.
 Friend Module Ui
-    Friend ReadOnly Property Settings As Global.Lector.My.MySettings
-        Get
-            Return Global.Lector.My.MySettings.Default
-        End Get
-    End Property
-
     Friend Function Started() As Global.Lector.Form1
         Dim form As New Global.Lector.Form1()
         form.Show()
