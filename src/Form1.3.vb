@@ -56,9 +56,11 @@ Partial Public Class Form1
             Dim printDlg As New PrintDialog()
             If printDlg.ShowDialog() = DialogResult.OK Then
                 Dim printDoc As New System.Drawing.Printing.PrintDocument()
+                printDoc.PrinterSettings = printDlg.PrinterSettings
+                printDoc.DocumentName = imageUri
                 AddHandler printDoc.PrintPage, AddressOf PrintPageHandler
                 ' PrintPageHandler does the page drawing, and nothing prints unless the dialog
-                ' returns OK. Unlike the other handlers, errors here are shown to the user.
+                ' returns OK. Unlike most other handlers, errors here are shown to the user.
                 printDoc.Print()
             End If
         Catch ex As Exception
@@ -67,7 +69,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintPageHandler(sender As Object, e As PrintPageEventArgs)
-        Using client As New Net.WebClient(), picture As Image = Image.FromStream(New MemoryStream(client.DownloadData(WebView22.Source)))
+        Using client As New Net.WebClient(), picture As Image = Image.FromStream(New MemoryStream(client.DownloadData(DirectCast(sender, PrintDocument).DocumentName)))
             e.Graphics.DrawImage(picture, e.MarginBounds)
         End Using
     End Sub
@@ -371,6 +373,7 @@ Partial Public Class Form1
 
             End If
         Catch ex As Exception
+            MessageBox.Show("An error occurred while saving the notes: " & ex.Message)
         End Try
     End Sub
 
@@ -526,16 +529,22 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MessageBox.Show("An error occurred while saving the list: " & ex.Message)
         End Try
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Try
-            ' Writes to whatever path ToolStripLabel6 holds. If that is not a writable path,
-            ' SaveFile throws and the error is swallowed.
-            RichTextBox3.SaveFile(ToolStripLabel6.Text, RichTextBoxStreamType.PlainText)
-            RichTextBox3.Modified = True
+            ' Writes to the path ToolStripLabel6 holds; until a file is opened or saved, Save text
+            ' as asks for one. If the path is not writable, SaveFile throws and the error is shown.
+            If Path.IsPathRooted(ToolStripLabel6.Text) Then
+                RichTextBox3.SaveFile(ToolStripLabel6.Text, RichTextBoxStreamType.PlainText)
+                RichTextBox3.Modified = True
+            Else
+                SaveasToolStripMenuItem.PerformClick()
+            End If
         Catch ex As Exception
+            MessageBox.Show("An error occurred while saving the notes: " & ex.Message)
         End Try
     End Sub
 
@@ -646,10 +655,15 @@ Partial Public Class Form1
 
     Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click, ToolStripSplitButton2.ButtonClick, ToolStripMenuItem1.Click
         Try
-            ' Writes the link list to the path in ToolStripLabel5. If that is not a writable path,
-            ' the error is swallowed.
-            RichTextBox1.SaveFile(ToolStripLabel5.Text, RichTextBoxStreamType.PlainText)
+            ' Writes the link list to the path in ToolStripLabel5; with no path stored, Save list as
+            ' asks for one. If the path is not writable, the error is shown.
+            If Path.IsPathRooted(ToolStripLabel5.Text) Then
+                RichTextBox1.SaveFile(ToolStripLabel5.Text, RichTextBoxStreamType.PlainText)
+            Else
+                SaveAsToolStripMenuItem1.PerformClick()
+            End If
         Catch ex As Exception
+            MessageBox.Show("An error occurred while saving the list: " & ex.Message)
         End Try
     End Sub
 

@@ -35,6 +35,12 @@ Public Class GalleryTests
             form.ToolStripButton25.PerformClick()
             Assert.Equal({red, "second"}, form.RichTextBox1.Lines)
             Assert.Equal(red, form.PictureBox1.ImageLocation)
+
+            form.ToolStripLabel5.Text = ""
+            Assert.Equal("Save As", DialogOf(AddressOf form.SaveToolStripMenuItem1.PerformClick))
+            ' A folder cannot be written as a file; the error comes in a message box, which has no title.
+            form.ToolStripLabel5.Text = Path.GetTempPath()
+            Assert.Equal("", DialogOf(AddressOf form.SaveToolStripMenuItem1.PerformClick))
         End Using
     End Sub
 

@@ -8,6 +8,7 @@ Public Class NotesTests
             form.RichTextBox3.Text = "first note"
             Assert.Equal(CSng(Settings.Fontsize), form.RichTextBox3.Font.Size)
 
+            Assert.Equal("Save As", DialogOf(AddressOf form.SaveToolStripMenuItem.PerformClick))
             form.ToolStripLabel6.Text = notes
             form.SaveToolStripMenuItem.PerformClick()
             Assert.Equal("first note", File.ReadAllText(notes))

@@ -28,6 +28,25 @@ Friend Module Ui
         Return condition()
     End Function
 
+    ' Runs the action and cancels the first dialog that it opens. Returns that dialog's title, or
+    ' Nothing when no dialog opened.
+    Friend Function DialogOf(action As Action) As String
+        Dim title As String = Nothing
+        Using watch As New Timer With {.Interval = 200}
+            AddHandler watch.Tick, Sub()
+                                       Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialog IsNot Nothing Then
+                                           watch.Stop()
+                                           title = dialog.Text
+                                           dialog.DialogResult = DialogResult.Cancel
+                                       End If
+                                   End Sub
+            watch.Start()
+            action()
+        End Using
+        Return title
+    End Function
+
     Friend Function Picture(colour As Color) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".jpg")
         Using image As New Bitmap(40, 30), canvas = Graphics.FromImage(image)
