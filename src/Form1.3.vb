@@ -158,7 +158,7 @@ Partial Public Class Form1
             Panel6.SendToBack()
             Panel7.SendToBack()
 
-            RichTextBox3.Clear()
+            RichTextBox2.Clear()
             ' With the clipboard empty, Timer1 no longer brings Panel7 to the front.
             Clipboard.Clear()
 

@@ -1,6 +1,6 @@
 Public Class PasteWindowTests
     <Fact>
-    Public Sub CopiedTextRaisesThePasteWindowAndCancelClosesIt()
+    Public Sub CopiedTextRaisesThePasteWindowAndCancelOrClearClosesIt()
         Using form = Started()
             Clipboard.SetText("a copied note")
             Assert.True(Within(4, Function() InFront(form.Panel7)))
@@ -8,6 +8,13 @@ Public Class PasteWindowTests
             Assert.False(Clipboard.ContainsText())
             Assert.False(InFront(form.Panel7))
             Assert.False(Within(2, Function() InFront(form.Panel7)))
+
+            form.RichTextBox3.Text = "my notes"
+            Clipboard.SetText("another copy")
+            Assert.True(Within(4, Function() InFront(form.Panel7)))
+            form.ToolStripButton18.PerformClick()
+            Assert.False(InFront(form.Panel7))
+            Assert.Equal("my notes", form.RichTextBox3.Text)
         End Using
     End Sub
 
