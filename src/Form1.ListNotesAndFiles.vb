@@ -362,7 +362,6 @@ Partial Public Class Form1
             SaveFileDialog1.FileName = "File name"
             Dim result As DialogResult = SaveFileDialog1.ShowDialog()
             If result = DialogResult.OK Then
-                Dim c() As String = SaveFileDialog1.FileName.Split("\")
                 Dim sw As New StreamWriter(SaveFileDialog1.FileName)
                 sw.Write(RichTextBox3.Text)
                 ' The chosen path is kept in ToolStripLabel6, where the plain Save command reads
@@ -517,7 +516,6 @@ Partial Public Class Form1
             SaveFileDialog1.FileName = "File name"
             Dim result As DialogResult = SaveFileDialog1.ShowDialog()
             If result = DialogResult.OK Then
-                Dim c() As String = SaveFileDialog1.FileName.Split("\")
                 Dim sw As New StreamWriter(SaveFileDialog1.FileName)
                 sw.Write(RichTextBox1.Text)
                 ' The path is kept in ToolStripLabel5 for the Save and reload commands, and also
