@@ -48,7 +48,7 @@ Partial Class Form1
         Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripLabel6 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripLabel7 = New System.Windows.Forms.ToolStripLabel()
-        Me.ToolStripButton22 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
         Me.Panel2 = New System.Windows.Forms.FlowLayoutPanel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -157,7 +157,7 @@ Partial Class Form1
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.ToolStrip6 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripLabel10 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton10 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton25 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSplitButton2 = New System.Windows.Forms.ToolStripSplitButton()
@@ -297,7 +297,7 @@ Partial Class Form1
         'ToolStrip2
         '
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripSeparator1, Me.ToolStripLabel3, Me.ToolStripLabel5, Me.ToolStripLabel6, Me.ToolStripLabel7, Me.ToolStripButton22})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripSeparator1, Me.ToolStripLabel3, Me.ToolStripLabel5, Me.ToolStripLabel6, Me.ToolStripLabel7, Me.ToolStripLabel2})
         '
         'Panel2
         '
@@ -937,15 +937,15 @@ Partial Class Form1
         '
         'ToolStrip6
         '
-        Me.ToolStrip6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton6, Me.ToolStripLabel10, Me.ToolStripButton25, Me.ToolStripButton8, Me.ToolStripSplitButton2, Me.ToolStripButton31})
+        Me.ToolStrip6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton6, Me.ToolStripButton10, Me.ToolStripButton25, Me.ToolStripButton8, Me.ToolStripSplitButton2, Me.ToolStripButton31})
         '
         'ToolStripButton6
         '
         Me.ToolStripButton6.Text = "Browser"
         '
-        'ToolStripLabel10
+        'ToolStripButton10
         '
-        Me.ToolStripLabel10.Text = "Open"
+        Me.ToolStripButton10.Text = "Open"
         '
         'ToolStripButton25
         '
@@ -1201,10 +1201,10 @@ Partial Class Form1
     Friend WithEvents ToolStripButton19 As ToolStripButton
     Friend WithEvents Button2 As Button
     Friend WithEvents SaveAsToolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents ToolStripLabel10 As ToolStripButton
+    Friend WithEvents ToolStripButton10 As ToolStripButton
     Friend WithEvents ToolStripButton3 As ToolStripSplitButton
     Friend WithEvents SetupToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripButton22 As ToolStripLabel
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Button4 As Button
     Friend WithEvents Button3 As Button

@@ -625,7 +625,7 @@ Partial Public Class Form1
     ''' Loads a list file without rebuilding the grid. ToolStripLabel1, which otherwise shows the
     ''' page address, shows the file path until the next page completes.
     ''' </summary>
-    Private Sub ToolStripLabel10_Click(sender As Object, e As EventArgs) Handles ToolStripLabel10.Click
+    Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
         Try
 
 
